@@ -7,7 +7,7 @@ set -e
 cd "$(dirname "$0")"
 
 PKGS="mono-runtime mono-devel libgdiplus xvfb xauth mariadb-server cups printer-driver-cups-pdf
-      espeak-ng fonts-dejavu-core gcc"
+      espeak-ng fonts-dejavu-core gcc pci.ids"
 missing=$(for p in $PKGS; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$missing" ]; then
   apt-get update -qq
