@@ -8,7 +8,7 @@ Partial Public Class Form2
     ''' again: 684 reads per run. If a second boundary passes during a run, lower rows show one
     ''' second later than upper rows with the same offset.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
 
         ' This is the only row built on local time, so it alone follows the Windows time zone
         ' setting and its daylight-saving changes. Format applies the pattern in the current
@@ -238,7 +238,7 @@ Partial Public Class Form2
         lbl43.Text = Format(System.DateTime.UtcNow.AddHours(+0.003), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+0.003), ", hh:mm:ss tt")
         lbl44.Text = Format(System.DateTime.UtcNow.AddHours(+1.001), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.001), ", hh:mm:ss tt")
         lbl45.Text = Format(System.DateTime.UtcNow.AddHours(-4.004), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(-4.004), ", hh:mm:ss tt")
-        lbl46.Text = Format(System.DateTime.UtcNow.AddHours(+2.006), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.006), ", hh:mm:ss tt")
+        lbl46.Text = Format(System.DateTime.UtcNow.AddHours(+1.006), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.006), ", hh:mm:ss tt")
         lbl47.Text = Format(System.DateTime.UtcNow.AddHours(+1.008), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.008), ", hh:mm:ss tt")
         lbl48.Text = Format(System.DateTime.UtcNow.AddHours(+1.005), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.005), ", hh:mm:ss tt")
         lbl49.Text = Format(System.DateTime.UtcNow.AddHours(+3.004), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+3.004), ", hh:mm:ss tt")
@@ -363,7 +363,7 @@ Partial Public Class Form2
         lbl162.Text = Format(System.DateTime.UtcNow.AddHours(+3.005), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+3.005), ", hh:mm:ss tt")
         lbl163.Text = Format(System.DateTime.UtcNow.AddHours(+2.006), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+2.006), ", hh:mm:ss tt")
         lbl164.Text = Format(System.DateTime.UtcNow.AddHours(+9.007), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+9.007), ", hh:mm:ss tt")
-        lbl165.Text = Format(System.DateTime.UtcNow.AddHours(+1.1008), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.008), ", hh:mm:ss tt")
+        lbl165.Text = Format(System.DateTime.UtcNow.AddHours(+1.008), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+1.008), ", hh:mm:ss tt")
         lbl166.Text = Format(System.DateTime.UtcNow.AddHours(+6.006), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+6.006), ", hh:mm:ss tt")
         lbl167.Text = Format(System.DateTime.UtcNow.AddHours(+3.003), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+3.003), ", hh:mm:ss tt")
         lbl168.Text = Format(System.DateTime.UtcNow.AddHours(-3.003), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(-3.003), ", hh:mm:ss tt")
@@ -398,5 +398,9 @@ Partial Public Class Form2
         lbl196.Text = Format(System.DateTime.UtcNow.AddHours(+3.007), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+3.007), ", hh:mm:ss tt")
         lbl197.Text = Format(System.DateTime.UtcNow.AddHours(+2.008), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+2.008), ", hh:mm:ss tt")
         lbl198.Text = Format(System.DateTime.UtcNow.AddHours(+2.009), "ddd, d MMM yyyy") + Format(System.DateTime.UtcNow.AddHours(+2.009), ", hh:mm:ss tt")
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        Panel2.Visible = RadioButton2.Checked
     End Sub
 End Class

@@ -43,7 +43,7 @@ Partial Public Class Form2
                 reaumur = celsius * 4 / 5
                 romer = celsius * 21 / 40 + 7.5
 
-                ' The unrounded values are written first and are overwritten only when CheckBox1
+                ' The unrounded values are written first and are overwritten only when CheckBox2
                 ' is ticked.
                 txtOutC.Text = Convert.ToString(celsius)
                 txtOutDe.Text = Convert.ToString(delisle)
@@ -54,7 +54,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     ' Math.Round accepts 0 to 15 digits, and a value outside that range throws. By
                     ' default it rounds midpoints to even, so 2.5 rounded to 0 digits gives 2.
                     txtOutC.Text = Math.Round(celsius, precision).ToString
@@ -90,7 +90,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -122,7 +122,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -153,7 +153,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -186,7 +186,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -219,7 +219,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -250,7 +250,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -283,7 +283,7 @@ Partial Public Class Form2
                 txtOutRe.Text = Convert.ToString(reaumur)
                 txtOutRo.Text = Convert.ToString(romer)
 
-                If CheckBox1.Checked = True Then
+                If CheckBox2.Checked = True Then
                     txtOutC.Text = Math.Round(celsius, precision).ToString
                     txtOutDe.Text = Math.Round(delisle, precision).ToString
                     txtOutF.Text = Math.Round(farenheit, precision).ToString
@@ -304,7 +304,7 @@ Partial Public Class Form2
 
     End Sub
     Private Sub CheckBox2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox2.CheckedChanged
-        ' This only enables the precision box. Whether rounding happens is decided by CheckBox1 in
+        ' This only enables the precision box. Whether rounding happens is decided by CheckBox2 in
         ' btnConvert_Click.
         txtPrecision.Enabled = CheckBox2.Checked
     End Sub
@@ -497,20 +497,20 @@ Partial Public Class Form2
         ds.ReadXml(fileName1)
         dgv1.DataSource = Nothing
         dgv1.Update()
-        ' Only the grid's predefined columns are shown. dgv1_CellContentClick reads column 0 as
-        ' the value name and column 1 as the checkbox.
+        ' Only the grid's predefined columns are shown. dgv1_CellContentClick reads column 1 as
+        ' the value name and column 0 as the checkbox.
         dgv1.AutoGenerateColumns = False
         dgv1.DataSource = ds.Tables(0)
         dgv1.Update()
     End Sub
 
     Private Sub dgv1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv1.CellContentClick
-        If e.ColumnIndex = 1 Then
-            Dim path As String = dgv1.Rows(e.RowIndex).Cells(0).Value.ToString
+        If e.ColumnIndex = 0 Then
+            Dim path As String = dgv1.Rows(e.RowIndex).Cells(1).Value.ToString
             ' CellContentClick fires before the checkbox edit is committed, so
             ' EditedFormattedValue holds the new ticked state while Value would still hold the old
             ' one. Ticked means re-enable and unticked means disable.
-            If dgv1.Rows(e.RowIndex).Cells(1).EditedFormattedValue = True Then
+            If dgv1.Rows(e.RowIndex).Cells(0).EditedFormattedValue = True Then
                 ' The same value name is looked up in both the current-user and machine-wide Run
                 ' keys. It is changed wherever it exists, so a name present in both hives is
                 ' switched in both.
@@ -548,7 +548,7 @@ Partial Public Class Form2
                 regShell.Close()
                 btnRestore.Enabled = checkRegistry(True)
             End If
-            dgv1.CurrentCell = dgv1.Rows(e.RowIndex).Cells(1)
+            dgv1.CurrentCell = dgv1.Rows(e.RowIndex).Cells(0)
         End If
     End Sub
 

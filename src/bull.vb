@@ -181,7 +181,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         System.Diagnostics.Process.Start("http://www.vendor-site.example/upgrade_cleaner.php")
     End Sub
 
@@ -190,19 +190,19 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         System.Diagnostics.Process.Start("http://www.vendor-site.example/info_cleaner.php")
 
 
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         System.Diagnostics.Process.Start("http://www.vendor-site.example/info_cleaner.php")
 
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         System.Diagnostics.Process.Start("http://www.vendor-site.example/info_cleaner.php")
 
 
@@ -218,7 +218,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         btnDisable.Enabled = checkRegistry(False)
         btnRestore.Enabled = checkRegistry(True)
         Timer1.Enabled = True
