@@ -497,20 +497,20 @@ Partial Public Class Form2
         ds.ReadXml(fileName1)
         dgv1.DataSource = Nothing
         dgv1.Update()
-        ' Only the grid's predefined columns are shown. dgv1_CellContentClick reads column 1 as
-        ' the value name and column 0 as the checkbox.
+        ' Only the grid's predefined columns are shown. dgv1_CellContentClick reads column 0 as
+        ' the value name and column 1 as the checkbox.
         dgv1.AutoGenerateColumns = False
         dgv1.DataSource = ds.Tables(0)
         dgv1.Update()
     End Sub
 
     Private Sub dgv1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv1.CellContentClick
-        If e.ColumnIndex = 0 Then
-            Dim path As String = dgv1.Rows(e.RowIndex).Cells(1).Value.ToString
+        If e.ColumnIndex = 1 Then
+            Dim path As String = dgv1.Rows(e.RowIndex).Cells(0).Value.ToString
             ' CellContentClick fires before the checkbox edit is committed, so
             ' EditedFormattedValue holds the new ticked state while Value would still hold the old
             ' one. Ticked means re-enable and unticked means disable.
-            If dgv1.Rows(e.RowIndex).Cells(0).EditedFormattedValue = True Then
+            If dgv1.Rows(e.RowIndex).Cells(1).EditedFormattedValue = True Then
                 ' The same value name is looked up in both the current-user and machine-wide Run
                 ' keys. It is changed wherever it exists, so a name present in both hives is
                 ' switched in both.
@@ -548,7 +548,7 @@ Partial Public Class Form2
                 regShell.Close()
                 btnRestore.Enabled = checkRegistry(True)
             End If
-            dgv1.CurrentCell = dgv1.Rows(e.RowIndex).Cells(0)
+            dgv1.CurrentCell = dgv1.Rows(e.RowIndex).Cells(1)
         End If
     End Sub
 

@@ -65,7 +65,7 @@ Public Class ToolsITests
         Finally
             Environment.CurrentDirectory = here
         End Try
-        Return String.Join(" ", f.dgv1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & "=" & r.Cells(0).Value).OrderBy(Function(r) r))
+        Return String.Join(" ", f.dgv1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & "=" & r.Cells(1).Value).OrderBy(Function(r) r))
     End Function
 
     ''' <summary>Raises the grid's event through its own On... method.</summary>
@@ -75,7 +75,7 @@ Public Class ToolsITests
 
     ''' <summary>A left click on the check box of the given grid row, as the mouse gives it.</summary>
     Private Shared Sub ClickCheckBox(f As Dorrevel.Form2, row As Integer)
-        Dim box = f.dgv1.GetCellDisplayRectangle(0, row, False)
+        Dim box = f.dgv1.GetCellDisplayRectangle(1, row, False)
         Dim at As New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0)
         For Each method In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             Raise(f, method, at)
@@ -162,12 +162,12 @@ Public Class ToolsITests
 
                    ' Mono's check box cell shows a bound "true" unticked (it ignores TrueValue), so a click there
                    ' always ticks. Show it ticked, as .NET does, and raise the content click that unticks it.
-                   f.dgv1.CurrentCell = f.dgv1.Rows(0).Cells(0)
+                   f.dgv1.CurrentCell = f.dgv1.Rows(0).Cells(1)
                    f.dgv1.BeginEdit(False)
                    Dim box As DataGridViewCheckBoxCell = f.dgv1.CurrentCell
                    box.EditingCellFormattedValue = True
                    box.EditingCellValueChanged = True
-                   Raise(f, "OnCellContentClick", New DataGridViewCellEventArgs(0, 0))
+                   Raise(f, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
                    Assert.Equal("rem C:\Tools\app.exe -q", RunValue(Registry.CurrentUser, "ToolsIApp"))
                    Assert.True(f.btnRestore.Enabled)
 
