@@ -14,9 +14,11 @@ Partial Public Class Form2
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Read once, when the form is constructed.
+    ''' Read once, when the form is constructed. Where the system names no Recent folder (Mono), a Recent folder in
+    ''' this user's local application data is made and used.
     ''' </summary>
-    Dim RecentFolderPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Recent)
+    Dim RecentFolderPath As String = If(Environment.GetFolderPath(Environment.SpecialFolder.Recent) <> "", Environment.GetFolderPath(Environment.SpecialFolder.Recent),
+        IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Recent")).FullName)
 
     ''' <summary>
     ''' Creating the connection does not open it, so callers must open it before each query.
