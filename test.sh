@@ -7,6 +7,8 @@ cd "$(dirname "$0")"
 dotnet build tests/Dorrevel.Tests/Dorrevel.Tests.vbproj -nologo -v q
 export PATH="$PWD/stubs:$PATH"
 export XDG_OPEN_LOG="${XDG_OPEN_LOG:-$(mktemp -d)/xdg-open.log}"
+# The tests empty the trash and the recent folder: keep them away from this user's own.
+export XDG_DATA_HOME="$(mktemp -d)"
 if [ -z "$DISPLAY" ]; then
   Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   XVFB=$!

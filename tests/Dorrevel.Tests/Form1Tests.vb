@@ -9,6 +9,7 @@ Public Class Form1Tests
     Private Shared Function Opened(Optional page As String = Nothing) As Dorrevel.Form1
         Ui.Start()
         Dim button5 = CType(Global.Dorrevel.My.MyProject.Forms.Form2.Controls.Find("Button5", True)(0), Button)
+        Global.Dorrevel.My.MyProject.Forms.Form2.TabControl1.SelectedTab = button5.Parent
         button5.PerformClick()
         Ui.Pump()
         Dim f = Global.Dorrevel.My.MyProject.Forms.Form1
