@@ -39,6 +39,9 @@ fi
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null || lpadmin -p PDF -E -v cups-pdf:/ -m everywhere 2>/dev/null || true
 lpadmin -d PDF >/dev/null 2>&1 || true
 
+# A Windows user always has a desktop folder; Mono's file dialogs fall back to it and complain when it is missing.
+mkdir -p "$HOME/Desktop"
+
 # Both Run keys exist on Windows; in Mono's registry a key is a folder.
 for k in "$HOME/.mono/registry/CurrentUser" "/etc/mono/registry/LocalMachine"; do
   mkdir -p "$k/software/microsoft/windows/currentversion/run"

@@ -18,7 +18,7 @@ if [ -z "$DISPLAY" ]; then
 fi
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 set +e
-mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+timeout 1800 mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/Dorrevel.Tests/bin/Debug/net48/Dorrevel.Tests.dll -parallel none -noshadow | tee test-output.log
 status=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' test-output.log |
