@@ -117,8 +117,7 @@ Public Class ToolsITests
                    f.txtInput.Text = "100"
                    f.CheckBox2.Checked = False
                    f.CheckBox1.Checked = True
-                   f.txtPrecision.Text = "0"
-                   f.btnConvert.PerformClick()
+                   Assert.Null(BoxShownBy(Sub() f.btnConvert.PerformClick()))
                    Assert.Equal({"100", "0", "212", "373.15", "33", "671.67", "80", "60"},
                                 {f.txtOutC.Text, f.txtOutDe.Text, f.txtOutF.Text, f.txtOutK.Text, f.txtOutN.Text, f.txtOutR.Text, f.txtOutRe.Text, f.txtOutRo.Text})
 
