@@ -17,22 +17,24 @@ Public Class Form1
     Dim objSysInfo As New clsSystemInf
     Private objmemInfo As MEMORYSTATUS
 
-    Private Declare Sub GlobalMemoryStatus Lib "kernel32" (ByRef lpBuffer As MEMORYSTATUS)
+    Private Declare Sub GlobalMemoryStatus Lib "kernel32" Alias "GlobalMemoryStatusEx" (ByRef lpBuffer As MEMORYSTATUS)
     Private Declare Function waveOutGetNumDevs Lib "winmm.dll" () As Integer
 
     ''' <summary>
-    ''' The field order and 32-bit widths follow the kernel32 MEMORYSTATUS layout that
-    ''' GlobalMemoryStatus fills by reference. Reordering the fields shifts every reading.
+    ''' The field order and widths (two 32-bit fields, then 64-bit sizes) follow the kernel32
+    ''' MEMORYSTATUSEX layout that GlobalMemoryStatusEx fills by reference, in 32-bit and 64-bit
+    ''' processes alike. Reordering the fields shifts every reading.
     ''' </summary>
     Private Structure MEMORYSTATUS
         Dim dwLength As Integer
         Dim dwMemoryLoad As Integer
-        Dim dwTotalPhys As Integer
-        Dim dwAvailPhys As Integer
-        Dim dwTotalPageFile As Integer
-        Dim dwAvailPageFile As Integer
-        Dim dwTotalVirtual As Integer
-        Dim dwAvailVirtual As Integer
+        Dim dwTotalPhys As ULong
+        Dim dwAvailPhys As ULong
+        Dim dwTotalPageFile As ULong
+        Dim dwAvailPageFile As ULong
+        Dim dwTotalVirtual As ULong
+        Dim dwAvailVirtual As ULong
+        Dim dwAvailExtendedVirtual As ULong
     End Structure
 
     Dim intTick As Integer
@@ -168,13 +170,15 @@ Public Class Form1
 #End Region
 #Region " GetMemoryInfo "
     Private Sub GetMemory()
+        ' GlobalMemoryStatusEx fills nothing unless dwLength holds the structure's size.
+        objmemInfo.dwLength = Marshal.SizeOf(objmemInfo)
         GlobalMemoryStatus(objmemInfo)
 
         txtSysRam.Text = ConvertFreeBytes(objmemInfo.dwTotalPhys)
 
         txtMemLoad.Text = objmemInfo.dwMemoryLoad & " %"
 
-        ' Integer / Integer yields a Double, so the ratio is not truncated. For example, 268435456
+        ' The / operator yields a Double, so the ratio is not truncated. For example, 268435456
         ' available of 1073741824 total gives 25 %. A zero total gives NaN or Infinity, which
         ' cannot convert to Decimal.
         Dim decAvailPhys As Decimal = (objmemInfo.dwAvailPhys / objmemInfo.dwTotalPhys) * 100
@@ -241,10 +245,12 @@ Public Class Form1
     Private Sub tpNetworkInfo_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tpNetworkInfo.HandleCreated
         'Fill lstAdapters with available network adapters.
         FillNetworkAdapters()
-        ' This needs at least one IP-enabled adapter in the list. Setting SelectedIndex also
+        ' With no IP-enabled adapter in the list nothing is selected. Setting SelectedIndex also
         ' raises lstAdapters_SelectedIndexChanged.
-        lstAdapters.SelectedIndex = 0
-        txtMacAddress.Text = GetMACAddress(lstAdapters.SelectedItem.ToString)
+        If lstAdapters.Items.Count > 0 Then
+            lstAdapters.SelectedIndex = 0
+            txtMacAddress.Text = GetMACAddress(lstAdapters.SelectedItem.ToString)
+        End If
     End Sub
 
     Private Sub lstAdapters_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstAdapters.SelectedIndexChanged
@@ -260,10 +266,10 @@ Public Class Form1
         For Each sPrinter In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             Me.lstPrinters.Items.Add(sPrinter)
             ' The default printer is found by matching its name. If no name matches, nothing is
-            ' selected and SelectedItem below is Nothing.
+            ' selected, SelectedItem below is Nothing and no name is shown.
             If sPrinter = sDefPrinter Then Me.lstPrinters.SelectedIndex = Me.lstPrinters.Items.IndexOf(sPrinter)
         Next
-        Me.txtDefPrinter.Text = "Default printer  -  " + Me.lstPrinters.SelectedItem.ToString
+        Me.txtDefPrinter.Text = "Default printer  -  " + CStr(Me.lstPrinters.SelectedItem)
     End Sub
 #End Region
 #Region " Hardware "

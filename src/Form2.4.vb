@@ -18,10 +18,9 @@ Partial Public Class Form2
             Dim newton As Double
 
             Dim precisionstr As String = txtPrecision.Text
-            ' Parsed on every click, even with rounding off. An empty or non-numeric precision
-            ' field therefore stops the whole conversion with the error box before any output is
-            ' written.
-            Dim precision As Integer = Convert.ToInt32(precisionstr)
+            ' Parsed only with rounding on. An empty or non-numeric precision field then stops the
+            ' whole conversion with the error box before any output is written.
+            Dim precision As Integer = If(CheckBox2.Checked, Convert.ToInt32(precisionstr), 0)
 
             Dim rankine As Double
             Dim reaumur As Double
@@ -439,12 +438,11 @@ Partial Public Class Form2
             key = values(i)
             If key <> "" Then
                 value = regShell.GetValue(key)
-                ' This prefix test is case-sensitive. readSP and checkRegistry lowercase the value
-                ' before they compare.
-                If disable And Microsoft.VisualBasic.Left(value, 3) <> "rem" Then
+                ' The prefix is compared in lowercase, as readSP and checkRegistry compare it.
+                If disable And Microsoft.VisualBasic.Left(value, 3).ToLower <> "rem" Then
                     regShell.SetValue(key, "rem " + value)
                 Else
-                    If (Not disable) And Microsoft.VisualBasic.Left(value, 3) = "rem" Then
+                    If (Not disable) And Microsoft.VisualBasic.Left(value, 3).ToLower = "rem" Then
                         ' The first three characters are dropped and the rest is trimmed. This
                         ' removes the space added on disable, along with any whitespace around the
                         ' original command.
@@ -467,10 +465,10 @@ Partial Public Class Form2
             key2 = values2(i2)
             If key2 <> "" Then
                 value2 = regShell.GetValue(key2)
-                If disable And Microsoft.VisualBasic.Left(value2, 3) <> "rem" Then
+                If disable And Microsoft.VisualBasic.Left(value2, 3).ToLower <> "rem" Then
                     regShell.SetValue(key2, "rem " + value2)
                 Else
-                    If (Not disable) And Microsoft.VisualBasic.Left(value2, 3) = "rem" Then
+                    If (Not disable) And Microsoft.VisualBasic.Left(value2, 3).ToLower = "rem" Then
                         regShell.SetValue(key2, Microsoft.VisualBasic.Right(value2, value2.Length - 3).Trim)
                     End If
                 End If
@@ -500,7 +498,8 @@ Partial Public Class Form2
         ' Only the grid's predefined columns are shown. dgv1_CellContentClick reads column 0 as
         ' the value name and column 1 as the checkbox.
         dgv1.AutoGenerateColumns = False
-        dgv1.DataSource = ds.Tables(0)
+        ' An empty list is read back with no table, and the grid then stays empty.
+        If ds.Tables.Count > 0 Then dgv1.DataSource = ds.Tables(0)
         dgv1.Update()
     End Sub
 
@@ -518,13 +517,13 @@ Partial Public Class Form2
                 Dim value As String = regShell.GetValue(path)
                 ' For a name missing from this hive GetValue returns Nothing, Left gives an empty
                 ' string, and nothing is written.
-                If Microsoft.VisualBasic.Left(value, 3) = "rem" Then
+                If Microsoft.VisualBasic.Left(value, 3).ToLower = "rem" Then
                     regShell.SetValue(path, Microsoft.VisualBasic.Right(value, value.Length - 3).Trim)
                 End If
                 regShell.Close()
                 regShell = regKeyLM.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
                 Dim value2 As String = regShell.GetValue(path)
-                If Microsoft.VisualBasic.Left(value2, 3) = "rem" Then
+                If Microsoft.VisualBasic.Left(value2, 3).ToLower = "rem" Then
                     regShell.SetValue(path, Microsoft.VisualBasic.Right(value2, value2.Length - 3).Trim)
                 End If
                 regShell.Close()
@@ -567,8 +566,9 @@ Partial Public Class Form2
         disableSP(False)
         readSP()
         loadGrid()
-        btnRestore.Enabled = checkRegistry(True)
+        ' checkRegistry clears btnRestore.Enabled on every call, so Restore is assigned last.
         btnDisable.Enabled = checkRegistry(False)
+        btnRestore.Enabled = checkRegistry(True)
     End Sub
 
     Private Sub btnRestore_BackColorChanged(sender As System.Object, e As System.EventArgs) Handles btnRestore.BackColorChanged

@@ -1,7 +1,7 @@
-/* Stand-in for kernel32.dll's GlobalMemoryStatus (Form1's memory page calls it by P/Invoke): fills MEMORYSTATUS
- * from this machine's /proc/meminfo and this process's address space. Built beside the exe as libkernel32.so,
- * which Mono finds for "kernel32". Like the real call in a program that is not large-address-aware, each size
- * is clamped to 2 GB - 1, so none turns negative in the program's signed 32-bit fields. */
+/* Stand-in for kernel32.dll's GlobalMemoryStatusEx (Form1's memory page calls it by P/Invoke): fills
+ * MEMORYSTATUSEX from this machine's /proc/meminfo and this process's address space. Built beside the exe as
+ * libkernel32.so, which Mono finds for "kernel32". Like the real call, it fills nothing and answers FALSE
+ * unless dwLength holds the structure's size. */
 #include <stdint.h>
 #include <stdio.h>
 #include <string.h>
@@ -10,13 +10,14 @@
 typedef struct {
     uint32_t dwLength;
     uint32_t dwMemoryLoad;
-    uint32_t dwTotalPhys;
-    uint32_t dwAvailPhys;
-    uint32_t dwTotalPageFile;
-    uint32_t dwAvailPageFile;
-    uint32_t dwTotalVirtual;
-    uint32_t dwAvailVirtual;
-} MEMORYSTATUS;
+    uint64_t ullTotalPhys;
+    uint64_t ullAvailPhys;
+    uint64_t ullTotalPageFile;
+    uint64_t ullAvailPageFile;
+    uint64_t ullTotalVirtual;
+    uint64_t ullAvailVirtual;
+    uint64_t ullAvailExtendedVirtual;
+} MEMORYSTATUSEX;
 
 /* A "Key:   N kB" line of a /proc file, in bytes; 0 when missing. */
 static unsigned long long proc_kb(const char *file, const char *key)
@@ -36,12 +37,7 @@ static unsigned long long proc_kb(const char *file, const char *key)
     return kb * 1024;
 }
 
-static uint32_t clamp(unsigned long long bytes)
-{
-    return bytes > 0x7FFFFFFFULL ? 0x7FFFFFFFU : (uint32_t)bytes;
-}
-
-void GlobalMemoryStatus(MEMORYSTATUS *status)
+int GlobalMemoryStatusEx(MEMORYSTATUSEX *status)
 {
     unsigned long long total = proc_kb("/proc/meminfo", "MemTotal");
     unsigned long long avail = proc_kb("/proc/meminfo", "MemAvailable");
@@ -56,12 +52,15 @@ void GlobalMemoryStatus(MEMORYSTATUS *status)
     if (getrlimit(RLIMIT_AS, &limit) == 0 && limit.rlim_cur != RLIM_INFINITY)
         virtTotal = limit.rlim_cur;
 
-    status->dwLength = sizeof *status;
+    if (status->dwLength != sizeof *status)
+        return 0;
     status->dwMemoryLoad = total ? (uint32_t)((total - avail) * 100 / total) : 0;
-    status->dwTotalPhys = clamp(total);
-    status->dwAvailPhys = clamp(avail);
-    status->dwTotalPageFile = clamp(pageTotal);
-    status->dwAvailPageFile = clamp(pageAvail);
-    status->dwTotalVirtual = clamp(virtTotal);
-    status->dwAvailVirtual = clamp(virtTotal > mapped ? virtTotal - mapped : 0);
+    status->ullTotalPhys = total;
+    status->ullAvailPhys = avail;
+    status->ullTotalPageFile = pageTotal;
+    status->ullAvailPageFile = pageAvail;
+    status->ullTotalVirtual = virtTotal;
+    status->ullAvailVirtual = virtTotal > mapped ? virtTotal - mapped : 0;
+    status->ullAvailExtendedVirtual = 0;
+    return 1;
 }

@@ -2,11 +2,11 @@
    as libwinmm.so beside the exe. There is no sound device here: a RIFF/WAVE file "plays" by being reported on
    standard error ("sndPlaySound: playing FILE") and the call answers TRUE; anything else answers FALSE. A call
    with no file name stops the sound ("sndPlaySound: stopped") and answers TRUE. The flags (asynchronous, loop)
-   change nothing here. The parameter and result are 64-bit, as the program's Declare (Long) passes them. */
+   change nothing here. */
 #include <stdio.h>
 #include <string.h>
 
-long sndPlaySoundA(const char *name, long flags)
+int sndPlaySoundA(const char *name, unsigned int flags)
 {
     char head[12];
     int wave;

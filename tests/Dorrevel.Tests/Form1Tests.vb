@@ -71,17 +71,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub MemoryPageShowsThisMachinesFiguresClampedTo2GB()
+    Public Sub MemoryPageShowsThisMachinesFiguresPast2GB()
         Ui.Run(Sub()
                    Dim f = Opened("tpMemory")
                    Dim total = MemInfo("MemTotal"), avail = MemInfo("MemAvailable")
-                   Dim shownTotal = Math.Min(total, Integer.MaxValue), shownAvail = Math.Min(avail, Integer.MaxValue)
-                   Dim load = (total - avail) * 100 / total, availPercent = shownAvail / shownTotal * 100
-                   Assert.Equal(ConvertFreeBytes(shownTotal), f.txtSysRam.Text)
+                   Dim load = (total - avail) * 100 / total, availPercent = avail / total * 100
+                   Assert.Equal(ConvertFreeBytes(total), f.txtSysRam.Text)
                    Assert.InRange(CDbl(f.txtMemLoad.Text.Replace(" %", "")), load - 2, load + 2)
                    Assert.InRange(CDbl(f.txtAvPhys.Text.Replace(" %", "")), availPercent - 2, availPercent + 2)
-                   Assert.InRange(CInt(f.txtTotPageFile.Text), 1, 2048)
-                   Assert.InRange(CInt(f.txtTotVirtMem.Text), 1, 2048)
+                   Assert.Equal(Math.Round((total + MemInfo("SwapTotal")) / 1048576).ToString, f.txtTotPageFile.Text)
+                   ' This 64-bit process has far more than 2 GB of address space.
+                   Assert.True(CLng(f.txtTotVirtMem.Text) > 2048)
                    Assert.InRange(CInt(f.txtAvVirtMem.Text.Replace(" %", "")), 1, 100)
                    f.Close()
                End Sub)

@@ -77,6 +77,8 @@ Public Class ToolsIITests
                    File.WriteAllText(b, "b")
                    CType(Part("button1checkrecent"), Button).PerformClick()
                    Assert.True(list.Items.ContainsKey(a) AndAlso list.Items.ContainsKey(b))
+                   ' Open file from the Open button's menu, with nothing selected, opens nothing.
+                   CType(Part("openFileToolStripMenuItem"), ToolStripMenuItem).PerformClick()
 
                    list.Items(a).Selected = True
                    CType(Part("deleteSelectedToolStripMenuItem"), ToolStripMenuItem).PerformClick()
