@@ -43,8 +43,8 @@ Public Class Form1
     Private retData As String = Space(128)
 
     ''' <summary>
-    ''' These values match the image indexes 0 to 5 in ilImages, which the drive list passes as
-    ''' literals. Keep both in step when an icon is added.
+    ''' These values match the image indexes 0 to 5 in ilImages, which the drive list gives each
+    ''' drive. Keep both in step when an icon is added.
     ''' </summary>
     Private Enum IconIndex As Integer
         UnKnown = 0
@@ -71,9 +71,9 @@ Public Class Form1
         ' one shows. DoEvents lets the form repaint between WMI results.
         For Each info As ManagementObject In Search.Get
             System.Windows.Forms.Application.DoEvents()
-            Me.txtCpu.Text = info("caption").ToString & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
-            Me.txtCpuManf.Text = info("name").ToString.TrimStart & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
-            Me.txtBiosModel.Text = info("version").ToString & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
+            Me.txtCpu.Text = info("caption").ToString & vbCrLf
+            Me.txtCpuManf.Text = info("name").ToString.TrimStart & vbCrLf
+            Me.txtBiosModel.Text = info("version").ToString & vbCrLf
         Next
     End Sub
 #End Region
@@ -85,7 +85,7 @@ Public Class Form1
 
         For Each info In Search.Get
             System.Windows.Forms.Application.DoEvents()
-            Me.txtMotherboard.Text = info("Manufacturer").ToString & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
+            Me.txtMotherboard.Text = info("Manufacturer").ToString & vbCrLf
         Next
     End Sub
 #End Region
@@ -97,7 +97,6 @@ Public Class Form1
     Private Sub tpDriveInfo_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tpDriveInfo.HandleCreated
         Dim dr As Scripting.Drive
         Dim enm As IEnumerator
-        Dim drType As Scripting.DriveTypeConst
 
         Cursor = Cursors.WaitCursor
         Dim fs As New Scripting.FileSystemObject
@@ -107,17 +106,17 @@ Public Class Form1
             dr = enm.Current
             Select Case dr.DriveType
                 Case Scripting.DriveTypeConst.CDRom
-                    lsvDrives.Items.Add(dr.DriveLetter & ":\", 4)
+                    lsvDrives.Items.Add(dr.DriveLetter & ":\", IconIndex.CDRom)
                 Case Scripting.DriveTypeConst.Fixed
-                    lsvDrives.Items.Add(dr.DriveLetter & ":\", 2)
+                    lsvDrives.Items.Add(dr.DriveLetter & ":\", IconIndex.FixedDrive)
                 Case Scripting.DriveTypeConst.Remote
-                    lsvDrives.Items.Add(dr.DriveLetter & ":\", 3)
+                    lsvDrives.Items.Add(dr.DriveLetter & ":\", IconIndex.Remote)
                 Case Scripting.DriveTypeConst.Removable
-                    lsvDrives.Items.Add(dr.DriveLetter & ":\", 1)
+                    lsvDrives.Items.Add(dr.DriveLetter & ":\", IconIndex.Removable)
                 Case Scripting.DriveTypeConst.RamDisk
-                    lsvDrives.Items.Add(dr.DriveLetter & ":\", 5)
+                    lsvDrives.Items.Add(dr.DriveLetter & ":\", IconIndex.RamDisk)
                 Case Scripting.DriveTypeConst.UnknownType
-                    lsvDrives.Items.Add(dr.DriveLetter & ":\", 0)
+                    lsvDrives.Items.Add(dr.DriveLetter & ":\", IconIndex.UnKnown)
             End Select
         Loop
 
@@ -288,7 +287,7 @@ Public Class Form1
 
         For Each info In Search.Get
             System.Windows.Forms.Application.DoEvents()
-            Me.txtSoundCard.Text = info("name").ToString.TrimStart & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
+            Me.txtSoundCard.Text = info("name").ToString.TrimStart & vbCrLf
         Next
     End Sub
 #End Region
@@ -300,7 +299,7 @@ Public Class Form1
 
         For Each info In Search.Get
             System.Windows.Forms.Application.DoEvents()
-            Me.txtVideoCard.Text = info("name").ToString.TrimStart & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
+            Me.txtVideoCard.Text = info("name").ToString.TrimStart & vbCrLf
         Next
     End Sub
 #End Region
@@ -312,7 +311,7 @@ Public Class Form1
 
         For Each info In Search.Get
             System.Windows.Forms.Application.DoEvents()
-            Me.txtKeyboard.Text = info("name").ToString.TrimStart & Microsoft.VisualBasic.vbCr & Microsoft.VisualBasic.vbLf
+            Me.txtKeyboard.Text = info("name").ToString.TrimStart & vbCrLf
         Next
     End Sub
 #End Region
@@ -432,7 +431,7 @@ Public Class Form1
         txtLang.Text = objSysInfo.MidEastEnabled().ToString
 
         txtOSVersion.Text = Environment.OSVersion.ToString
-        txtMachineName.Text = Environment.MachineName.ToString
+        txtMachineName.Text = Environment.MachineName
         ' Pen Computing extensions intstalled?
         txtPens.Text = objSysInfo.PenWindows().ToString
 
@@ -447,7 +446,7 @@ Public Class Form1
         CPU()
         GetMemory()
         GetMotherboard()
-        txtHostName.Text = Dns.GetHostName.ToString
+        txtHostName.Text = Dns.GetHostName
         ' The host name is read back from the text box filled just above, so these two lines must
         ' stay in this order. Only the first resolved address is shown.
         txtIntIPAddress.Text = Dns.GetHostByName(txtHostName.Text).AddressList(0).ToString
