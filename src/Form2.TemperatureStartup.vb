@@ -25,7 +25,6 @@ Partial Public Class Form2
             Dim rankine As Double
             Dim reaumur As Double
             Dim romer As Double
-            Dim rounding As Double
 
             ' Each radio check is a separate If. With one scale selected only one block runs; with
             ' none selected the outputs are left unchanged.
@@ -322,26 +321,26 @@ Partial Public Class Form2
             key = values(i)
             ' The unnamed default value is skipped.
             If key <> "" Then
-                Dim srtupprog As New StartupPrograms
-                srtupprog.path = key
+                Dim startupProgram As New StartupPrograms
+                startupProgram.path = key
                 value = CStr(regShell.GetValue(key)).ToLower
                 ' And binds tighter than Or. An entry is active if its command contains ".exe" and
                 ' does not start with "rem", or if it starts with "rundll32". The value is
                 ' lowercased first, so "REM" also counts as disabled.
                 If value.Contains(".exe") And Microsoft.VisualBasic.Left(value, 3) <> "rem" Or Microsoft.VisualBasic.Left(value, 8) = "rundll32" Then
-                    srtupprog.active = True
+                    startupProgram.active = True
                 Else
                     ' Only a "rem" prefix enables the Restore button. Other inactive entries, such
                     ' as commands without ".exe", are listed unchecked but leave the button as it
                     ' is.
                     If Microsoft.VisualBasic.Left(value, 3) = "rem" Then
                         btnRestore.Enabled = True
-                        srtupprog.active = False
+                        startupProgram.active = False
                     Else
-                        srtupprog.active = False
+                        startupProgram.active = False
                     End If
                 End If
-                SP.Add(srtupprog)
+                SP.Add(startupProgram)
             End If
             i += 1
         Loop
@@ -354,20 +353,20 @@ Partial Public Class Form2
         Do While i2 < values2.Length
             key2 = values2(i2)
             If key2 <> "" Then
-                Dim srtupprog As New StartupPrograms
-                srtupprog.path = key2
+                Dim startupProgram As New StartupPrograms
+                startupProgram.path = key2
                 value2 = CStr(regShell.GetValue(key2)).ToLower
                 If value2.Contains(".exe") And Microsoft.VisualBasic.Left(value2, 3) <> "rem" Or Microsoft.VisualBasic.Left(value2, 8) = "rundll32" Then
-                    srtupprog.active = True
+                    startupProgram.active = True
                 Else
                     If Microsoft.VisualBasic.Left(value2, 3) = "rem" Then
                         btnRestore.Enabled = True
-                        srtupprog.active = False
+                        startupProgram.active = False
                     Else
-                        srtupprog.active = False
+                        startupProgram.active = False
                     End If
                 End If
-                SP.Add(srtupprog)
+                SP.Add(startupProgram)
             End If
             i2 += 1
         Loop

@@ -24,7 +24,7 @@ Partial Public Class Form2
     ''' Creating the connection does not open it, so callers must open it before each query.
     ''' </summary>
     Dim myconn As New MySqlConnection("server=db.example; port=3306;User Id=app_user;Password=YOUR_PASSWORD;Database=app_db;")
-    Dim timp As New DateTime
+    Dim captureTime As New DateTime
 
     Public wavFileLoaded As Boolean = False
 

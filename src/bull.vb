@@ -250,18 +250,18 @@ Partial Public Class Form2
 End Class
 
 Partial Public Class form3
-    Dim i As Integer = Convert.ToInt32(Form2.NumericUpDown1.Value)
+    Dim secondsLeft As Integer = Convert.ToInt32(Form2.NumericUpDown1.Value)
 
     Private Sub Form3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Label1.Text = i
+        Label1.Text = secondsLeft
 
     End Sub
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
 
-        If i > 0 Then
-            i = i - 1
-            Label1.Text = i
+        If secondsLeft > 0 Then
+            secondsLeft = secondsLeft - 1
+            Label1.Text = secondsLeft
 
         Else
             Me.Close()
